@@ -1,0 +1,3 @@
+Public Class FrmInstructions
+
+End Class
