@@ -46,8 +46,8 @@ Partial Class FrmInstructions
         Me.TxtInstructions.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TxtInstructions.Size = New System.Drawing.Size(460, 300)
         Me.TxtInstructions.TabIndex = 1
-        Me.TxtInstructions.Text = "Move through the recipes with the arrows of the bar at the top, or click a recipe in the list." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "Add new (+) starts a blank recipe: type its Catagory, Recipe and Recipe Instructions. To change a recipe, type into its boxes. Delete (X) removes the recipe shown. Nothing is kept until you click Save Data (the disk)." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        Me.TxtInstructions.Text = "Move through the recipes with the Move first, Move previous, Move next and Move last buttons of the bar at the top, or click a recipe in the list." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+            "Add new starts a blank recipe: type its Catagory, Recipe and Recipe Instructions. To change a recipe, type into its boxes. Delete removes the recipe shown. Nothing is kept until you click Save Data." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
             "Type into Search Recipes > to list the recipes whose name starts with what you type, or into Search Catagory > to list those of a catagory. The box typed into last applies; empty it to list them all again." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
             "Page Setup chooses the paper, Print Preview shows the recipe's instructions as they will print, and Print sends them to a printer."
         '
