@@ -124,6 +124,7 @@ Namespace CytetixDataDataSetTableAdapters
                            {DataRowState.Modified, DataRowState.Added, DataRowState.Deleted})
             Dim rows = order.SelectMany(Function(state) dataSet.CytetixTable.Rows.Cast(Of DataRow)().Where(Function(row) row.RowState = state)).ToList()
             If rows.Count = 0 Then Return 0
+            ' A transaction left without Commit, when a row throws, is rolled back as it is disposed.
             Using connection = Me.CytetixTableTableAdapter.OpenConnection(), transaction = connection.BeginTransaction()
                 For Each row In rows
                     Me.CytetixTableTableAdapter.Update(row, transaction)
