@@ -1,5 +1,4 @@
 Imports CyteTix.CytetixDataDataSetTableAdapters
-Imports Mono.Data.Sqlite
 
 ''' <summary>
 ''' The rules that Save Data rests on, through the table adapters joined as Form1's designer joins
@@ -22,13 +21,7 @@ Public Class SaveRulesTests
     End Sub
 
     Private Function Execute(sql As String) As String
-        Using connection As New SqliteConnection("Data Source=" & databaseFile)
-            connection.Open()
-            Using command = connection.CreateCommand()
-                command.CommandText = sql
-                Return String.Join(" ", command.ExecuteReader().Cast(Of IDataRecord)().Select(Function(record) record(0)))
-            End Using
-        End Using
+        Return String.Join(" ", Query(databaseFile, sql))
     End Function
 
     Private Function TakeWritten() As String

@@ -21,21 +21,28 @@ Friend Module TestDatabase
     End Function
 
     ''' <summary>
-    ''' The recipes stored in the database file, in RecNum order, as "Catagory|RCPName|RCPDetail".
+    ''' Runs the SQL on the database file and returns each row it reads, its columns joined by "|".
     ''' </summary>
-    Friend Function StoredRecipes(databaseFile As String) As List(Of String)
-        Dim recipes As New List(Of String)
+    Friend Function Query(databaseFile As String, sql As String) As List(Of String)
+        Dim rows As New List(Of String)
         Using connection As New SqliteConnection("Data Source=" & databaseFile)
             connection.Open()
             Using command = connection.CreateCommand()
-                command.CommandText = "SELECT Catagory, RCPName, RCPDetail FROM CytetixTable ORDER BY RecNum"
+                command.CommandText = sql
                 Using reader = command.ExecuteReader()
                     While reader.Read()
-                        recipes.Add(reader(0).ToString() & "|" & reader(1).ToString() & "|" & reader(2).ToString())
+                        rows.Add(String.Join("|", Enumerable.Range(0, reader.FieldCount).Select(Function(column) reader(column).ToString())))
                     End While
                 End Using
             End Using
         End Using
-        Return recipes
+        Return rows
+    End Function
+
+    ''' <summary>
+    ''' The recipes stored in the database file, in RecNum order, as "Catagory|RCPName|RCPDetail".
+    ''' </summary>
+    Friend Function StoredRecipes(databaseFile As String) As List(Of String)
+        Return Query(databaseFile, "SELECT Catagory, RCPName, RCPDetail FROM CytetixTable ORDER BY RecNum")
     End Function
 End Module
