@@ -296,6 +296,9 @@ Partial Class Form1
         '
         'CytetixTableDataGridView
         '
+        ' Mono's DataGridView takes the filling of the list for a user entering the new-row line and adds
+        ' a blank recipe; recipes are added with the navigator's Add new.
+        Me.CytetixTableDataGridView.AllowUserToAddRows = False
         Me.CytetixTableDataGridView.AutoGenerateColumns = False
         Me.CytetixTableDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.CytetixTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})

@@ -14,6 +14,12 @@ Public Class Form1
 
     End Sub
 
+    Private Sub CytetixTableBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles CytetixTableBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves the position on the recipe shown; move onto the new one.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then CytetixTableBindingSource.Position = e.NewIndex
+
+    End Sub
+
     Private Sub PrintButton_Click(sender As Object, e As EventArgs) Handles PrintButton.Click
         PrintDialog1.Document = PrintDocument1
 

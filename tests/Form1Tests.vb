@@ -74,7 +74,7 @@ Public Class Form1Tests
                      form.CytetixDataDataSet.CytetixTable.Rows.Cast(Of DataRow)().Select(Function(row) row("Catagory") & "|" & row("RCPName") & "|" & row("RCPDetail")))
     End Sub
 
-    <Fact(Skip:="Mono's DataGridView adds a blank row when the filled list reaches it; see the closing note of issue 3")>
+    <Fact>
     Public Sub BrowseShowsEachRecipe()
         Dim stored = StoredRecipes(databaseFile)
         Assert.Equal(stored(0), Shown())
@@ -87,12 +87,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AddedRecipeIsStoredAndCanBeEditedAgain()
+        Dim samples = StoredRecipes(databaseFile)
         form.BindingNavigatorAddNewItem.PerformClick()
         TypeInto(form.CatagoryTextBox, "Soup")
         TypeInto(form.RCPNameTextBox, "Leek Soup")
         TypeInto(form.RCPDetailRichTextBox, "Simmer leeks.")
         form.CytetixTableBindingNavigatorSaveItem.PerformClick()
-        Assert.Contains("Soup|Leek Soup|Simmer leeks.", StoredRecipes(databaseFile))
+        Assert.Equal(samples.Concat({"Soup|Leek Soup|Simmer leeks."}), StoredRecipes(databaseFile))
 
         TypeInto(form.RCPDetailRichTextBox, "Simmer leeks in stock.")
         form.CytetixTableBindingNavigatorSaveItem.PerformClick()
