@@ -2,8 +2,8 @@ Public Class Form1
 
     Private Sub CytetixTableBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles CytetixTableBindingNavigatorSaveItem.Click
         ' Validate and EndEdit push the pending edit into the DataSet first; otherwise UpdateAll
-        ' would miss the last change typed.
-        Me.Validate()
+        ' would miss the last change typed. Mono's Validate does nothing, so ValidateChildren does it.
+        Me.ValidateChildren()
         Me.CytetixTableBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.CytetixDataDataSet)
 

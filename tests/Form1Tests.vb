@@ -26,12 +26,11 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
-    ''' Types into a box as a user does, then tabs on: leaving the box pushes its text into the recipe.
+    ''' Types into a box as a user does; the box is left only when the next one is typed into.
     ''' </summary>
     Private Sub TypeInto(box As Control, text As String)
         box.Focus()
         box.Text = text
-        form.SelectNextControl(box, True, True, True, True)
     End Sub
 
     Private Function Shown() As String
