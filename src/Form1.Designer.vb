@@ -278,6 +278,8 @@ Partial Class Form1
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(100, 25)
+        ' Mono's ToolStrip lays the box out at its TextBox's preferred size, 0 wide while it is empty.
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripSeparator2
         '

@@ -59,6 +59,8 @@ Public Class Form1
     ''' </summary>
     Private Sub ToolStripTextBox1_TextChanged(sender As Object, e As EventArgs) Handles ToolStripTextBox1.TextChanged
         'Search the database for the recipes that matches whats typed into the text box
+        ' Mono keeps a position past the filtered list, and throws on MoveFirst after the Filter line.
+        CytetixTableBindingSource.MoveFirst()
         CytetixTableBindingSource.Filter = "RCPName Like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
     End Sub
     ''' <summary>
@@ -66,6 +68,8 @@ Public Class Form1
     ''' </summary>
     Private Sub TxtBoxSerchC_TextChanged(sender As Object, e As EventArgs) Handles TxtBoxSerchC.TextChanged
         'Search the database for the recipes Catagory that matches whats typed into the text box
+        ' Mono keeps a position past the filtered list, and throws on MoveFirst after the Filter line.
+        CytetixTableBindingSource.MoveFirst()
         CytetixTableBindingSource.Filter = "Catagory Like '" & TxtBoxSerchC.Text.Replace("'", "''") & "%'"
     End Sub
 

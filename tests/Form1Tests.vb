@@ -119,18 +119,27 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SearchByNameListsTheNamesThatStartWithTheText()
+        Assert.True(form.ToolStripTextBox1.Width >= 100, "the empty Search Recipes box has no room to click into")
+        Dim stored = StoredRecipes(databaseFile)
+        form.BindingNavigatorMoveLastItem.PerformClick()
         form.ToolStripTextBox1.Text = "pan"
         Assert.Equal({"Pancakes"}, Listed())
+        Assert.Equal(stored(0), Shown())
         form.ToolStripTextBox1.Text = "Martha's"
         Assert.Equal({"Martha's Baked Apples"}, Listed())
         form.ToolStripTextBox1.Text = "cakes"
         Assert.Empty(Listed())
+        Assert.Equal("of 0", form.BindingNavigatorCountItem.Text)
+        form.ToolStripTextBox1.Text = ""
+        Assert.Equal({"Pancakes", "Martha's Baked Apples"}, Listed())
     End Sub
 
     <Fact>
     Public Sub SearchByCategoryListsTheCategoriesThatStartWithTheText()
-        form.TxtBoxSerchC.Text = "Des"
-        Assert.Equal({"Martha's Baked Apples"}, Listed())
+        form.BindingNavigatorMoveLastItem.PerformClick()
+        form.TxtBoxSerchC.Text = "Break"
+        Assert.Equal({"Pancakes"}, Listed())
+        Assert.Equal(StoredRecipes(databaseFile)(0), Shown())
     End Sub
 
     <Fact>
