@@ -39,10 +39,10 @@ Public Class Form1Tests
     End Function
 
     ''' <summary>
-    ''' The names of the recipes that the list shows; a new row not yet ended is no recipe yet.
+    ''' The names of the recipes that the list shows.
     ''' </summary>
     Private Function Listed() As String()
-        Return form.CytetixTableBindingSource.Cast(Of DataRowView)().Where(Function(view) Not view.IsNew).Select(Function(view) view("RCPName").ToString()).ToArray()
+        Return form.CytetixTableBindingSource.Cast(Of DataRowView)().Select(Function(view) view("RCPName").ToString()).ToArray()
     End Function
 
     ''' <summary>
