@@ -41,6 +41,7 @@ Public Class Form1
         Dim printFont As New Font("Arial", 10, FontStyle.Regular)
         ' All text goes on one page, starting 100 units in from the top-left corner.
         e.Graphics.DrawString(RCPDetailRichTextBox.Text, printFont, Brushes.Black, 100, 100)
+        printFont.Dispose()
 
     End Sub
 
@@ -54,14 +55,15 @@ Public Class Form1
 
     ''' <summary>
     ''' Setting Filter replaces any category filter, so only the last-typed search box applies.
-    ''' Doubling each quote keeps typed quotes inside the string literal. Empty text gives "Like
+    ''' Doubling each quote keeps typed quotes inside the string literal, and brackets around *, %,
+    ''' [ and ] match them as typed, not as wildcards. Empty text gives "Like
     ''' '%'", which lists every row with a name.
     ''' </summary>
     Private Sub ToolStripTextBox1_TextChanged(sender As Object, e As EventArgs) Handles ToolStripTextBox1.TextChanged
         'Search the database for the recipes that matches whats typed into the text box
         ' Mono keeps a position past the filtered list, and throws on MoveFirst after the Filter line.
         CytetixTableBindingSource.MoveFirst()
-        CytetixTableBindingSource.Filter = "RCPName Like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        CytetixTableBindingSource.Filter = "RCPName Like '" & System.Text.RegularExpressions.Regex.Replace(ToolStripTextBox1.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "%'"
     End Sub
     ''' <summary>
     ''' This replaces any name filter, so the two searches never combine.
@@ -70,7 +72,7 @@ Public Class Form1
         'Search the database for the recipes Catagory that matches whats typed into the text box
         ' Mono keeps a position past the filtered list, and throws on MoveFirst after the Filter line.
         CytetixTableBindingSource.MoveFirst()
-        CytetixTableBindingSource.Filter = "Catagory Like '" & TxtBoxSerchC.Text.Replace("'", "''") & "%'"
+        CytetixTableBindingSource.Filter = "Catagory Like '" & System.Text.RegularExpressions.Regex.Replace(TxtBoxSerchC.Text.Replace("'", "''"), "[*%\[\]]", "[$0]") & "%'"
     End Sub
 
     Private Sub BtnPageSetup_Click(sender As Object, e As EventArgs) Handles BtnPageSetup.Click

@@ -130,6 +130,8 @@ Public Class Form1Tests
         form.ToolStripTextBox1.Text = "cakes"
         Assert.Empty(Listed())
         Assert.Equal("of 0", form.BindingNavigatorCountItem.Text)
+        form.ToolStripTextBox1.Text = "["
+        Assert.Empty(Listed())
         form.ToolStripTextBox1.Text = ""
         Assert.Equal({"Pancakes", "Martha's Baked Apples"}, Listed())
     End Sub
@@ -140,6 +142,8 @@ Public Class Form1Tests
         form.TxtBoxSerchC.Text = "Break"
         Assert.Equal({"Pancakes"}, Listed())
         Assert.Equal(StoredRecipes(databaseFile)(0), Shown())
+        form.TxtBoxSerchC.Text = "*"
+        Assert.Empty(Listed())
     End Sub
 
     <Fact>
