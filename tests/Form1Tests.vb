@@ -120,11 +120,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub SearchByNameListsTheNamesThatStartWithTheText()
         Assert.True(form.ToolStripTextBox1.Width >= 100, "the empty Search Recipes box has no room to click into")
-        Dim stored = StoredRecipes(databaseFile)
         form.BindingNavigatorMoveLastItem.PerformClick()
         form.ToolStripTextBox1.Text = "pan"
         Assert.Equal({"Pancakes"}, Listed())
-        Assert.Equal(stored(0), Shown())
+        Assert.Equal(StoredRecipes(databaseFile)(0), Shown())
         form.ToolStripTextBox1.Text = "Martha's"
         Assert.Equal({"Martha's Baked Apples"}, Listed())
         form.ToolStripTextBox1.Text = "cakes"
@@ -173,7 +172,7 @@ Public Class Form1Tests
         Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(folder)
         Dim before = Directory.GetFiles(folder, "*.pdf")
-        ClickAndAnswer(AddressOf form.PrintButton.PerformClick, Sub(dialog) CType(dialog.AcceptButton, Button).PerformClick())
+        ClickAndAnswer(AddressOf form.PrintButton.PerformClick, Sub(dialog) dialog.AcceptButton.PerformClick())
 
         Dim printed As String = Nothing
         For attempt = 1 To 60
